@@ -1,0 +1,55 @@
+Partial Class frmParameters
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButtonBuildingsDepreciationValue As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonBuildingsDepreciationPercentage As System.Windows.Forms.RadioButton
+    Friend WithEvents TextBoxBuildingsDepreciation As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButtonMachineryDepreciationValue As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonMachineryDepreciationPercentage As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButtonInterestPeriod3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonInterestPeriod2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonInterestPeriod1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxMachineryDepreciation As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents DateTimePickerYearEndDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents NumericBoxYearEndMonth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxLastPeriod As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxVatRate6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxVatRate5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxVatRate4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxVatRate3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxVatRate2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxVatRate1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxInterestRate12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxInterestRate11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxInterestRate10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericBoxInterestRate9 As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmTransactions
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents ButtonExit As System.Windows.Forms.Button
+    Public WithEvents ButtonNext As System.Windows.Forms.Button
+    Public WithEvents ButtonFind As System.Windows.Forms.Button
+    Public WithEvents ButtonDelete As System.Windows.Forms.Button
+    Public WithEvents ButtonNew As System.Windows.Forms.Button
+    Public WithEvents ButtonSave As System.Windows.Forms.Button
+    Public WithEvents ButtonHelp As System.Windows.Forms.Button
+    Public WithEvents ButtonPrevious As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBoxPeriod As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonAddName As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxStatus As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxChequeNumber As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxName As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxPeriod As System.Windows.Forms.ComboBox
+    Friend WithEvents DateTimePickerDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ComboBoxTransactionNumber As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBoxCashValue As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxBankValue As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxContraValue As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxDescription As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents CheckBoxSuspended As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxActivated12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPeriod12 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxPeriod12 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxActivated11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPeriod11 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxPeriod11 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxActivated10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPeriod10 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxPeriod10 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBoxActivated9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxPeriod9 As System.Windows.Forms.TextBox
+End Class
