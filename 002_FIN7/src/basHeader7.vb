@@ -816,7 +816,7 @@ Module basHeader7
         If Not My.Computer.FileSystem.DirectoryExists(DATA_PATH) Then
             MsgBox("The folder '" & DATA_PATH & "' specified for the Data Files cannot be found.", _
                                     MsgBoxStyle.Exclamation, APP_NAME)
-            End
+            CompilerServices.ProjectData.EndApp()
         End If
         ' The slash is added after the existence check, so a value stored without one still works.
         Add_Slash(DATA_PATH)

@@ -1,0 +1,61 @@
+Imports System.Reflection
+
+''' <summary>
+''' Answers the program's modal dialogs as a user would: each step waits for the next dialog
+''' (a message box or a form shown with ShowDialog) and acts on it.
+''' </summary>
+Public Class Ui
+    Private Shared ReadOnly Steps As New Queue(Of Action(Of Form))
+    Private Shared WithEvents Clock As Timer
+    ''' <summary>Caption and message of each dialog answered, in order.</summary>
+    Public Shared ReadOnly Seen As New List(Of String)
+
+    ''' <summary>Queues a click on the button with this text, one dialog for each text.</summary>
+    Public Shared Sub Click(ParamArray Buttons() As String)
+        For Each Text As String In Buttons
+            Dim T As String = Text
+            Act(Sub(F) Button(F, T).PerformClick())
+        Next
+    End Sub
+
+    ''' <summary>Queues an action on the next dialog.</summary>
+    Public Shared Sub Act(ByVal Action As Action(Of Form))
+        If Clock Is Nothing Then
+            Clock = New Timer With {.Interval = 50}
+            Clock.Start()
+        End If
+        Steps.Enqueue(Action)
+    End Sub
+
+    Public Shared Sub Reset()
+        Steps.Clear()
+        Seen.Clear()
+    End Sub
+
+    Public Shared ReadOnly Property Pending As Integer
+        Get
+            Return Steps.Count
+        End Get
+    End Property
+
+    Public Shared Function Button(ByVal Parent As Control, ByVal Text As String) As Button
+        For Each C As Control In Parent.Controls
+            If TypeOf C Is Button AndAlso C.Text.Replace("&", "") = Text Then Return C
+            Dim Found As Button = Button(C, Text)
+            If Found IsNot Nothing Then Return Found
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
+        If Steps.Count = 0 Then Exit Sub
+        Dim Top As Form = Nothing
+        For Each F As Form In Application.OpenForms
+            If F.Modal AndAlso F.Visible Then Top = F
+        Next
+        If Top Is Nothing Then Exit Sub
+        Dim Message As FieldInfo = Top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Seen.Add(Top.Text & ": " & If(Message Is Nothing, "", CStr(Message.GetValue(Top))))
+        Steps.Dequeue()(Top)
+    End Sub
+End Class
