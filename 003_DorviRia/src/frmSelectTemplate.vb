@@ -26,4 +26,21 @@ Partial Public Class frmSelectTemplate
         Close()
     End Sub
 
+    Private Sub frmSelectTemplate_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim FileNo As Short, I As Short, J As Short, NoOfItems As Short
+
+        'the templates shipped: a count, then description, subfolder and file name of each
+        FileNo = FreeFile()
+        FileOpen(FileNo, PROG_PATH & "DAT\TEMPLATES.DAT", OpenMode.Input)
+        Input(FileNo, NoOfItems)
+        For I = 0 To NoOfItems - 1
+            For J = 1 To 3
+                Input(FileNo, Items(I, J))
+            Next J
+            ListBoxTemplates.Items.Add(Items(I, 1))
+        Next I
+        FileClose(FileNo)
+        ListBoxTemplates.SelectedIndex = 0
+    End Sub
+
 End Class

@@ -1,4 +1,32 @@
 Public Class frmSelectiveDetails
+    ''' <summary>
+    ''' One line of a selective report, a record of FINSRPnn.DAT.
+    ''' </summary>
+    Structure ReportLine
+        <VBFixedString(32)> Dim Description As String
+        Dim Type As Short
+        Dim SubType As Short
+        Dim Constant As Decimal
+        <VBFixedString(32)> Dim Formula As String
+        Dim PaymentOrReceipt As Short
+        Dim IncludeLastYear As Short
+        Dim StartPeriod As Short
+        Dim EndPeriod As Short
+        <VBFixedString(5)> Dim BudgetSet As String
+        Dim StartBudget As Short
+        Dim EndBudget As Short
+        Dim OpeningOrClosing As Short
+        <VBFixedString(5)> Dim ValuationSet As String
+        Dim ByAnalysisCode As Short
+        Dim ByAggregateCode As Short
+        Dim BySubCode As Short
+        <VBFixedString(4)> Dim StartCode As String
+        <VBFixedString(4)> Dim EndCode As String
+        <VBFixedString(3)> Dim StartSubCode As String
+        <VBFixedString(3)> Dim EndSubCode As String
+        Dim Total As Decimal
+    End Structure
+    Dim ReportLines As ReportLine
     Dim Report_File As String
     ''' <summary>
     ''' Indexes 0 to 4 name the line Type, and 5 and 6 name the SubType.

@@ -1,0 +1,45 @@
+Imports DorviRia
+Imports Microsoft.Win32
+
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program in this process the way Sub Main does, answering its dialogs.
+''' </summary>
+Public Module Program
+    Friend ReadOnly Property Forms As DorviRia.My.MyProject.MyForms
+        Get
+            Return DorviRia.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Forgets the program's settings, as a new installation would.</summary>
+    Public Sub Fresh()
+        Try
+            cn.Close()
+        Catch ex As Exception
+        End Try
+        PRODUCT = "FINANCIAL"
+        Get_Config()
+        Registry.CurrentUser.DeleteSubKeyTree(REG_KEY, False)
+        Ui.Reset()
+    End Sub
+
+    ''' <summary>
+    ''' A first run: setup with a new data folder, the evaluation warning, business 1 made from
+    ''' the template given, its parameters closed, and the business opened. Returns the folder.
+    ''' </summary>
+    Public Function First_Run(Optional ByVal Template As Integer = 0) As String
+        Dim Data As String = NewFolder().TrimEnd("/"c)
+        Fresh()
+        Ui.Act(Sub(F) CType(F, frmSetup).TextBoxFolder.Text = Data)
+        Ui.Click("OK", "OK", "Yes")
+        Ui.Act(Sub(F)
+                   CType(F, frmSelectTemplate).ListBoxTemplates.SelectedIndex = Template
+                   Ui.Button(F, "OK").PerformClick()
+               End Sub)
+        Ui.Act(Sub(F) F.Close())
+        Start_Up()
+        Return Data & "\"
+    End Function
+End Module
