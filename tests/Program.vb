@@ -22,6 +22,7 @@ Public Module Program
         PRODUCT = "FINANCIAL"
         Get_Config()
         Registry.CurrentUser.DeleteSubKeyTree(REG_KEY, False)
+        Array.Clear(S, 0, S.Length)
         Ui.Reset()
     End Sub
 

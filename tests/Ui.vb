@@ -56,6 +56,7 @@ Public Class Ui
         If Top Is Nothing Then Exit Sub
         Dim Message As FieldInfo = Top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Seen.Add(Top.Text & ": " & If(Message Is Nothing, "", CStr(Message.GetValue(Top))))
-        Steps.Dequeue()(Top)
+        ' posted, so that a dialog the step opens does not run inside this tick
+        Top.BeginInvoke(Steps.Dequeue(), Top)
     End Sub
 End Class
