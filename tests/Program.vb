@@ -14,6 +14,18 @@ Public Module Program
     End Property
 
     ''' <summary>Forgets the program's settings, as a new installation would.</summary>
+    ''' <summary>Calls a form's private handler, as its control would.</summary>
+    Public Sub Raise(ByVal Form As Form, ByVal Handler As String, ByVal e As EventArgs)
+        Form.GetType().GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, {Form, e})
+    End Sub
+
+    ''' <summary>Runs SQL on the open business.</summary>
+    Public Sub Run(ByVal ParamArray SQL() As String)
+        For Each S As String In SQL
+            cn.Execute(S)
+        Next
+    End Sub
+
     Public Sub Fresh()
         Try
             cn.Close()
@@ -41,6 +53,7 @@ Public Module Program
                End Sub)
         Ui.Act(Sub(F) F.Close())
         Start_Up()
+        Forms.frmMenu.Show()
         Return Data & "\"
     End Function
 End Module

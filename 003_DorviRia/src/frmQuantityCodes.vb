@@ -168,7 +168,7 @@ Public Class frmQuantityCodes
 		If ComboBoxCode.SelectedIndex = -1 Then Exit Sub
 		
 		Codes.Open("SELECT * FROM [Quantity Codes]" & _
-			" WHERE [Code] = '" & Replace(LSet(ComboBoxCode.Text, 4), "'", "''") & "'", cn, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
+			" WHERE [Code] = '" & Replace(LSet(ComboBoxCode.Text, 5), "'", "''") & "'", cn, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
 		
 		If Codes.EOF = False Then
 			TextBoxDescription.Text = Trim(Codes.Fields("Desc").Value)
@@ -268,7 +268,7 @@ Public Class frmQuantityCodes
 		
 		Flag = False
 		
-		Codes.Open("SELECT * FROM [" & TableName & "] WHERE [Quantity Code] = '" & Replace(Item, "'", "''") & "'")
+		Codes.Open("SELECT * FROM [" & TableName & "] WHERE [Quantity Code] = '" & Replace(Item, "'", "''") & "'", cn, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
 		
 		Flag = Codes.EOF
 		
