@@ -26,6 +26,19 @@ Public Module Program
         Next
     End Sub
 
+    ''' <summary>
+    ''' Enters a line into the table behind a grid, by data property and value (Mono's grid adds its
+    ''' own new row twice when the current cell moves onto it).
+    ''' </summary>
+    Public Sub Type_Line(ByVal Grid As DataGridView, ByVal ParamArray Values() As String)
+        Dim Table As DataTable = CType(CType(Grid.DataSource, BindingSource).List, DataView).Table
+        Dim Line As DataRow = Table.NewRow()
+        For I As Integer = 0 To Values.Length - 1 Step 2
+            Line(Values(I)) = Values(I + 1)
+        Next
+        Table.Rows.Add(Line)
+    End Sub
+
     Public Sub Fresh()
         Try
             cn.Close()

@@ -27,6 +27,13 @@ Public Class Ui
         Steps.Enqueue(Action)
     End Sub
 
+    ''' <summary>Fails with the error of a step that failed, and checks that every step ran.</summary>
+    Public Shared Sub Check()
+        Dim Failed As String = String.Join(vbLf, Seen.Where(Function(S) S.StartsWith("Failed")))
+        If Failed <> "" Then Throw New Exception(Failed)
+        If Steps.Count > 0 Then Throw New Exception(Steps.Count & " dialogs never came")
+    End Sub
+
     Public Shared Sub Reset()
         Steps.Clear()
         Seen.Clear()
@@ -57,6 +64,14 @@ Public Class Ui
         Dim Message As FieldInfo = Top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Seen.Add(Top.Text & ": " & If(Message Is Nothing, "", CStr(Message.GetValue(Top))))
         ' posted, so that a dialog the step opens does not run inside this tick
-        Top.BeginInvoke(Steps.Dequeue(), Top)
+        Dim Act As Action(Of Form) = Steps.Dequeue()
+        Top.BeginInvoke(Sub()
+                            Try
+                                Act(Top)
+                            Catch ex As Exception
+                                Seen.Add("Failed: " & ex.ToString())
+                                Top.Close()
+                            End Try
+                        End Sub)
     End Sub
 End Class

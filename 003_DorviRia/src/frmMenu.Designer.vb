@@ -19,6 +19,7 @@ Partial Class frmMenu
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.MenuFile = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuCodes = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuEntries = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuReports = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuTools = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuHelp = New System.Windows.Forms.ToolStripMenuItem
@@ -26,6 +27,7 @@ Partial Class frmMenu
         Me.MenuParameters = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuExit = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuQuantityCodes = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuBudgets = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuProfitAndLoss = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuSelectiveReports = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuCalculator = New System.Windows.Forms.ToolStripMenuItem
@@ -37,7 +39,7 @@ Partial Class frmMenu
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuFile, Me.MenuCodes, Me.MenuReports, Me.MenuTools, Me.MenuHelp})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuFile, Me.MenuCodes, Me.MenuEntries, Me.MenuReports, Me.MenuTools, Me.MenuHelp})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(580, 24)
@@ -74,6 +76,17 @@ Partial Class frmMenu
         '
         Me.MenuQuantityCodes.Name = "MenuQuantityCodes"
         Me.MenuQuantityCodes.Text = "&Quantity Codes..."
+        '
+        'MenuEntries
+        '
+        Me.MenuEntries.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuBudgets})
+        Me.MenuEntries.Name = "MenuEntries"
+        Me.MenuEntries.Text = "&Entries"
+        '
+        'MenuBudgets
+        '
+        Me.MenuBudgets.Name = "MenuBudgets"
+        Me.MenuBudgets.Text = "&Budgets..."
         '
         'MenuReports
         '
@@ -142,6 +155,7 @@ Partial Class frmMenu
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents MenuFile As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCodes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuEntries As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuReports As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuTools As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuHelp As System.Windows.Forms.ToolStripMenuItem
@@ -149,6 +163,7 @@ Partial Class frmMenu
     Friend WithEvents MenuParameters As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuQuantityCodes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuBudgets As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuProfitAndLoss As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuSelectiveReports As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuCalculator As System.Windows.Forms.ToolStripMenuItem

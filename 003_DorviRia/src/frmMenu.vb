@@ -13,6 +13,11 @@ Public Class frmMenu
         frmAbout.Dispose()
     End Sub
 
+    Private Sub MenuBudgets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuBudgets.Click
+        frmBudgets.ShowDialog()
+        frmBudgets.Dispose()
+    End Sub
+
     Private Sub MenuCalculator_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCalculator.Click
         RepNo = Val(Get_Input("Financial Calculator", "Please enter the number of the Profit and Loss set (1 - 50).", "Set Number:", 2, ""))
         If RepNo < 1 Then Exit Sub
