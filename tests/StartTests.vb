@@ -94,16 +94,8 @@ Public Class StartTests
 
     <Fact> Public Sub Error_Dialog_Shows_The_Message()
         Ui.Reset()
-        Ui.Act(Sub(F)
-                   Ui.Seen.Add(CType(F, frmError).LabelError.Text)
-                   ' closing the dialog ends the program: its closing handler is taken off first
-                   Dim Events As ComponentModel.EventHandlerList = GetType(ComponentModel.Component).GetProperty("Events", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(F)
-                   Dim Key As Object = GetType(Form).GetField("FormClosingEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
-                   Events.RemoveHandler(Key, Events(Key))
-                   F.Close()
-               End Sub)
         MyThreadHandler(Nothing, New Threading.ThreadExceptionEventArgs(New InvalidOperationException("Disk full")))
 
-        Assert.Equal("Disk full", Ui.Seen(1))
+        Assert.Equal("Failed: Disk full", Ui.Seen.Single())
     End Sub
 End Class

@@ -34,7 +34,19 @@ Public Class Ui
         If Steps.Count > 0 Then Throw New Exception(Steps.Count & " dialogs never came")
     End Sub
 
+    ''' <summary>Closes the error dialog, whose closing would end the program, once its closing handler is taken off.</summary>
+    Public Shared Sub Close_Error(ByVal F As Form)
+        Dim Events As ComponentModel.EventHandlerList = GetType(ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
+        Dim Key As Object = GetType(Form).GetField("FormClosingEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Events.RemoveHandler(Key, Events(Key))
+        F.Close()
+    End Sub
+
     Public Shared Sub Reset()
+        If Clock Is Nothing Then
+            Clock = New Timer With {.Interval = 50}
+            Clock.Start()
+        End If
         Steps.Clear()
         Seen.Clear()
     End Sub
@@ -55,12 +67,18 @@ Public Class Ui
     End Function
 
     Private Shared Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
-        If Steps.Count = 0 Then Exit Sub
         Dim Top As Form = Nothing
         For Each F As Form In Application.OpenForms
             If F.Modal AndAlso F.Visible Then Top = F
         Next
         If Top Is Nothing Then Exit Sub
+        If TypeOf Top Is DorviRia.frmError Then
+            ' the program's error dialog: the error is kept, and the dialog closed without ending the program
+            Seen.Add("Failed: " & CType(Top, DorviRia.frmError).LabelError.Text)
+            Close_Error(Top)
+            Exit Sub
+        End If
+        If Steps.Count = 0 Then Exit Sub
         Dim Message As FieldInfo = Top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Seen.Add(Top.Text & ": " & If(Message Is Nothing, "", CStr(Message.GetValue(Top))))
         ' posted, so that a dialog the step opens does not run inside this tick

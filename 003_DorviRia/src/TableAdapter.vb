@@ -113,3 +113,37 @@ Namespace DataSetBudgetsTableAdapters
         End Sub
     End Class
 End Namespace
+
+Namespace DataSetTransactionsTableAdapters
+
+    ''' <summary>
+    ''' The analysis lines of one transaction of one sub type: T analysis, L last year, P
+    ''' pre-payment. Fill takes the year, type and transaction number.
+    ''' </summary>
+    Public Class Main_AnalysisTableAdapter : Inherits TableAdapter
+        Public Sub New(Optional ByVal Sub_Type As String = "T")
+            MyBase.New("Transaction Analysis", "[Year] = ? AND [Type] = ? AND [Transaction Number] = ? AND [Sub Type] = '" & Sub_Type & "' ORDER BY [Sequence]")
+        End Sub
+    End Class
+
+    Public Class Main_Last_Year_AnalysisTableAdapter : Inherits Main_AnalysisTableAdapter
+        Public Sub New()
+            MyBase.New("L")
+        End Sub
+    End Class
+
+    Public Class Main_PrePayments_AnalysisTableAdapter : Inherits Main_AnalysisTableAdapter
+        Public Sub New()
+            MyBase.New("P")
+        End Sub
+    End Class
+
+    Public Class Contra_AnalysisTableAdapter : Inherits Main_AnalysisTableAdapter
+    End Class
+
+    Public Class Contra_Last_Year_AnalysisTableAdapter : Inherits Main_Last_Year_AnalysisTableAdapter
+    End Class
+
+    Public Class Contra_PrePayments_AnalysisTableAdapter : Inherits Main_PrePayments_AnalysisTableAdapter
+    End Class
+End Namespace

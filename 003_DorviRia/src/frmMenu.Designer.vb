@@ -27,6 +27,8 @@ Partial Class frmMenu
         Me.MenuParameters = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuExit = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuQuantityCodes = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuPayments = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuReceipts = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuBudgets = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuProfitAndLoss = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuSelectiveReports = New System.Windows.Forms.ToolStripMenuItem
@@ -79,9 +81,19 @@ Partial Class frmMenu
         '
         'MenuEntries
         '
-        Me.MenuEntries.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuBudgets})
+        Me.MenuEntries.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuPayments, Me.MenuReceipts, Me.MenuBudgets})
         Me.MenuEntries.Name = "MenuEntries"
         Me.MenuEntries.Text = "&Entries"
+        '
+        'MenuPayments
+        '
+        Me.MenuPayments.Name = "MenuPayments"
+        Me.MenuPayments.Text = "&Payments..."
+        '
+        'MenuReceipts
+        '
+        Me.MenuReceipts.Name = "MenuReceipts"
+        Me.MenuReceipts.Text = "&Receipts..."
         '
         'MenuBudgets
         '
@@ -163,6 +175,8 @@ Partial Class frmMenu
     Friend WithEvents MenuParameters As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuQuantityCodes As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuPayments As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuReceipts As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuBudgets As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuProfitAndLoss As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuSelectiveReports As System.Windows.Forms.ToolStripMenuItem

@@ -44,6 +44,14 @@ Public Class frmMenu
         frmParameters.Dispose()
     End Sub
 
+    Private Sub MenuPayments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuPayments.Click, MenuReceipts.Click
+        ' payments are type 0, receipts type 1, of this year
+        TransType = Abs(sender Is MenuReceipts)
+        TransYear = 0
+        frmTransactions.ShowDialog()
+        frmTransactions.Dispose()
+    End Sub
+
     Private Sub MenuProfitAndLoss_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuProfitAndLoss.Click
         frmProfitAndLossReports.ShowDialog()
         frmProfitAndLossReports.Dispose()
