@@ -54,4 +54,28 @@ Public Class BudgetTests
         Assert.Equal(0L, Db.Scalar(Bus, "SELECT COUNT(*) FROM [Budgets] WHERE [Set Number] = '7    '"))
         Assert.Equal(0L, Db.Scalar(Bus, "SELECT COUNT(*) FROM [Budget Sets] WHERE [Set Number] = '7    '"))
     End Sub
+    <Fact> Public Sub A_Set_Without_Description_Is_Refused_And_A_Renamed_Set_Keeps_Its_Lines()
+        Dim Bus As String = First_Run().Replace("\", "/") & "BUS1/FINANCAL.MDB"
+        Run("INSERT INTO [Budget Sets] VALUES ('4    ','Old plan',0,0,0,0,0,0)",
+            "INSERT INTO [Budgets] ([Set Number],[Type],[Analysis Code],[Sub Code],[Desc],[Value 1]) VALUES ('4    ',0,'3000','   ','Stock',80)")
+        Dim B As New frmBudgets
+        B.Show()
+        Ui.Button(B, "Next").PerformClick()
+        Dim Shown As New List(Of Object) From {B.ComboBoxCode.Text, B.DataSetBudgets.Payments.Count}
+        B.TextBoxDescription.Text = " "
+        Ui.Click("OK")
+        Ui.Button(B, "Save").PerformClick()
+        B.TextBoxDescription.Text = "New plan"
+        B.ComboBoxCode.Text = "5"
+        Ui.Button(B, "Save").PerformClick()
+        Shown.AddRange({B.ComboBoxCode.Text, B.DataSetBudgets.Payments.Count})
+        B.Close()
+
+        Ui.Check()
+        Assert.Contains("Please enter the Description.", String.Join("|", Ui.Seen))
+        Assert.Equal(New Object() {"4    ", 1, "5    ", 1}, Shown.ToArray())
+        Assert.Equal("New plan", CStr(Db.Scalar(Bus, "SELECT [Desc] FROM [Budget Sets] WHERE [Set Number] = '5    '")).Trim())
+        Assert.Equal(80.0, CDbl(Db.Scalar(Bus, "SELECT [Value 1] FROM [Budgets] WHERE [Set Number] = '5    '")))
+        Assert.Equal(0L, Db.Scalar(Bus, "SELECT COUNT(*) FROM [Budgets] WHERE [Set Number] = '4    '"))
+    End Sub
 End Class
