@@ -1,3 +1,5 @@
+Imports vb = Microsoft.VisualBasic
+Imports ADODB
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmParameters
     Inherits System.Windows.Forms.Form
@@ -219,6 +221,30 @@ Partial Public Class frmParameters
         , TextBoxChequeNumber.KeyPress, TextBoxFax.KeyPress, TextBoxNonChequeNumber.KeyPress, TextBoxNonChequePrefix.KeyPress _
         , TextBoxPassword.KeyPress, TextBoxTelephone.KeyPress, TextBoxVatRegNo.KeyPress
         If e.KeyChar = "'" Then e.KeyChar = ChrW(0)
+    End Sub
+
+
+
+    'Required by the Windows Form Designer
+
+    ''' <summary>
+    ''' One recordset for each settings area, created together with the form.
+    ''' </summary>
+    Dim Interest As New Recordset, Misc As New Recordset, Params As New Recordset, VatCodes As New Recordset
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Components may be Nothing when the designer added none, so it is checked before
+        ' disposing.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
     End Sub
 
 End Class
