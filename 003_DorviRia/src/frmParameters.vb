@@ -36,10 +36,7 @@ Partial Public Class frmParameters
 
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
         Dim Cmd As New ADODB.Command, I As Short, Count As Object = 0, FileNo As Short
-        Dim Interest_Rates() As NumericUpDown = {NumericBoxInterestRate1, NumericBoxInterestRate2, NumericBoxInterestRate3 _
-            , NumericBoxInterestRate4, NumericBoxInterestRate5, NumericBoxInterestRate6, NumericBoxInterestRate7 _
-            , NumericBoxInterestRate8, NumericBoxInterestRate9, NumericBoxInterestRate10, NumericBoxInterestRate11, NumericBoxInterestRate12}
-        Dim Vat_Rates() As NumericUpDown = {NumericBoxVatRate1, NumericBoxVatRate2, NumericBoxVatRate3, NumericBoxVatRate4, NumericBoxVatRate5, NumericBoxVatRate6}
+        Dim Interest_Rates() As NumericUpDown = Interest_Boxes(), Vat_Rates() As NumericUpDown = Vat_Boxes()
 
         ' the number boxes must hold numbers before anything is written
         If Not ValidateChildren() Then Exit Sub
@@ -107,9 +104,7 @@ Partial Public Class frmParameters
     End Sub
 
     Private Sub frmParameters_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim Boxes() As NumericUpDown = {NumericBoxInterestRate1, NumericBoxInterestRate2, NumericBoxInterestRate3 _
-            , NumericBoxInterestRate4, NumericBoxInterestRate5, NumericBoxInterestRate6, NumericBoxInterestRate7 _
-            , NumericBoxInterestRate8, NumericBoxInterestRate9, NumericBoxInterestRate10, NumericBoxInterestRate11, NumericBoxInterestRate12}
+        Dim Boxes() As NumericUpDown = Interest_Boxes()
 
         Params.Open("SELECT * FROM [Business Parameters]", cn, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
         TextBoxBusinessName.Text = Trim(Params.Fields("Business Name").Value & "")
@@ -157,7 +152,7 @@ Partial Public Class frmParameters
         Loop
         Interest.Close()
 
-        Boxes = New NumericUpDown() {NumericBoxVatRate1, NumericBoxVatRate2, NumericBoxVatRate3, NumericBoxVatRate4, NumericBoxVatRate5, NumericBoxVatRate6}
+        Boxes = Vat_Boxes()
         VatCodes.Open("SELECT * FROM [Vat Codes] WHERE [Code] BETWEEN 1 AND 6", cn, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
         Do While Not VatCodes.EOF
             Boxes(VatCodes.Fields("Code").Value - 1).Value = Math.Min(100, Math.Max(0, Val(VatCodes.Fields("Desc").Value)))
@@ -167,6 +162,12 @@ Partial Public Class frmParameters
         ' Loading fires TextChanged, which sets Save_Flag; it must be cleared after, not before.
         Save_Flag = False
     End Sub
+
+    Private Function Interest_Boxes() As NumericUpDown()
+        Return New NumericUpDown() {NumericBoxInterestRate1, NumericBoxInterestRate2, NumericBoxInterestRate3 _
+            , NumericBoxInterestRate4, NumericBoxInterestRate5, NumericBoxInterestRate6, NumericBoxInterestRate7 _
+            , NumericBoxInterestRate8, NumericBoxInterestRate9, NumericBoxInterestRate10, NumericBoxInterestRate11, NumericBoxInterestRate12}
+    End Function
 
     Private Sub NumericBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxInterestRate9.Enter _
         , NumericBoxInterestRate10.Enter, NumericBoxInterestRate11.Enter, NumericBoxInterestRate12.Enter, NumericBoxLastPeriod.Enter _
@@ -185,6 +186,10 @@ Partial Public Class frmParameters
         ' the message names the box's Tag
         e.Cancel = Not IsValid_Number(ErrorProvider1, sender)
     End Sub
+
+    Private Function Vat_Boxes() As NumericUpDown()
+        Return New NumericUpDown() {NumericBoxVatRate1, NumericBoxVatRate2, NumericBoxVatRate3, NumericBoxVatRate4, NumericBoxVatRate5, NumericBoxVatRate6}
+    End Function
 
     Private Sub RadioButtonQuarterlyVat_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonQuarterlyVat.CheckedChanged
         ' the offset only means something for quarterly returns

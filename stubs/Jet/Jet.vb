@@ -285,12 +285,6 @@ Namespace ADODB
                 Edit(I) = Jet.FromDb(Jet.ToDb(NewValue), Types(I))
             End Set
         End Property
-
-        Friend ReadOnly Property Name(ByVal I As Integer) As String
-            Get
-                Return Names(I)
-            End Get
-        End Property
     End Class
 
     Public Class Fields
@@ -315,12 +309,6 @@ Namespace ADODB
             RS = Owner
             Index = Ordinal
         End Sub
-
-        Public ReadOnly Property Name As String
-            Get
-                Return RS.Name(Index)
-            End Get
-        End Property
 
         Public Property Value As Object
             Get
