@@ -13,7 +13,6 @@ Public Module Program
         End Get
     End Property
 
-    ''' <summary>Forgets the program's settings, as a new installation would.</summary>
     ''' <summary>Calls a form's private handler, as its control would.</summary>
     Public Sub Raise(ByVal Form As Form, ByVal Handler As String, ByVal e As EventArgs)
         Form.GetType().GetMethod(Handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Form, {Form, e})
@@ -27,16 +26,20 @@ Public Module Program
     End Sub
 
     ''' <summary>
-    ''' Enters a line into the table behind a grid, by data property and value (Mono's grid adds its
-    ''' own new row twice when the current cell moves onto it).
+    ''' Types a line into a grid as a user does: its page shown, New, then each cell in turn (by
+    ''' data property) through the grid's editing control.
     ''' </summary>
-    Public Sub Type_Line(ByVal Grid As DataGridView, ByVal ParamArray Values() As String)
-        Dim Table As DataTable = CType(CType(Grid.DataSource, BindingSource).List, DataView).Table
-        Dim Line As DataRow = Table.NewRow()
-        For I As Integer = 0 To Values.Length - 1 Step 2
-            Line(Values(I)) = Values(I + 1)
+    Public Sub Enter_Line(ByVal Grid As DataGridView, ByVal ParamArray Cells() As String)
+        Dim Page As TabPage = Grid.Parent
+        CType(Page.Parent, TabControl).SelectedTab = Page
+        Ui.Button(Grid.FindForm(), "New").PerformClick()
+        For I As Integer = 0 To Cells.Length - 1 Step 2
+            Dim Name As String = Cells(I)
+            Grid.CurrentCell = Grid.Item(Grid.Columns.Cast(Of DataGridViewColumn)().First(Function(C) C.DataPropertyName = Name).Index, Grid.CurrentCell.RowIndex)
+            Grid.BeginEdit(True)
+            Grid.EditingControl.Text = Cells(I + 1)
+            Grid.EndEdit()
         Next
-        Table.Rows.Add(Line)
     End Sub
 
     Public Sub Fresh()

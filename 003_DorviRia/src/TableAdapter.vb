@@ -9,11 +9,16 @@ Public MustInherit Class TableAdapter
     Public ClearBeforeFill As Boolean = True
     Private ReadOnly Source As String
     Private ReadOnly Filter As String
+    Private ReadOnly Zeros() As String
 
-    ''' <summary>Filter is a WHERE clause whose ? marks take Fill's values in order.</summary>
-    Protected Sub New(ByVal Source As String, ByVal Filter As String)
+    ''' <summary>
+    ''' Filter is a WHERE clause whose ? marks take Fill's values in order; Zeros are columns of
+    ''' the database table that the typed table lacks, which a new row writes as 0.
+    ''' </summary>
+    Protected Sub New(ByVal Source As String, ByVal Filter As String, ByVal ParamArray Zeros() As String)
         Me.Source = Source
         Me.Filter = Filter
+        Me.Zeros = Zeros
     End Sub
 
     Public Function Fill(ByVal DataTable As DataTable, ByVal ParamArray Values() As Object) As Integer
@@ -58,6 +63,10 @@ Public MustInherit Class TableAdapter
             Dim Where As String = " WHERE " & String.Join(" AND ", DataTable.PrimaryKey.Select(Function(C) "[" & C.ColumnName & "] = ?"))
             Select Case Row.RowState
                 Case DataRowState.Added
+                    For Each Zero As String In Zeros
+                        Names.Add("[" & Zero & "]")
+                        Values.Add(0)
+                    Next
                     Cmd.CommandText = "INSERT INTO [" & Source & "] (" & String.Join(",", Names) & ") VALUES (" _
                         & String.Join(",", Names.Select(Function(N) "?")) & ")"
                 Case DataRowState.Modified
@@ -79,13 +88,13 @@ Namespace DataSetBudgetsTableAdapters
 
     Public Class PaymentsTableAdapter : Inherits TableAdapter
         Public Sub New()
-            MyBase.New("Budgets", "[Set Number] = ? AND [Type] = 0 ORDER BY [Analysis Code],[Sub Code]")
+            MyBase.New("Budgets", "[Set Number] = ? AND [Type] = 0 ORDER BY [Analysis Code],[Sub Code]", "Closing Quantity", "Closing Value")
         End Sub
     End Class
 
     Public Class ReceiptsTableAdapter : Inherits TableAdapter
         Public Sub New()
-            MyBase.New("Budgets", "[Set Number] = ? AND [Type] = 1 ORDER BY [Analysis Code],[Sub Code]")
+            MyBase.New("Budgets", "[Set Number] = ? AND [Type] = 1 ORDER BY [Analysis Code],[Sub Code]", "Closing Quantity", "Closing Value")
         End Sub
     End Class
 

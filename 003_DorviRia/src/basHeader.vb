@@ -1111,12 +1111,57 @@ Module basHeader
         End If
     End Function
 
+    ''' <summary>
+    ''' Grid_Delete on a grid bound to a BindingSource: Mono's grid takes the line off the screen
+    ''' only, so the line is deleted from its list here and the grid bound again.
+    ''' </summary>
+    Function Grid_DeleteLine(ByVal DataGridView1 As DataGridView, ByVal Title As String) As Boolean
+        Dim Source As BindingSource = DataGridView1.DataSource
+        Dim Line As Object = Source.Current
+
+        Grid_DeleteLine = Grid_Delete(DataGridView1, "Line", Title)
+        If Grid_DeleteLine Then
+            Source.RaiseListChangedEvents = False
+            Line.Delete()
+            Source.RaiseListChangedEvents = True
+            Source.ResetBindings(False)
+        End If
+    End Function
+
     Sub Grid_New(ByRef DataGridView1 As DataGridView, ByVal StartCol As Short)
         If DataGridView1.RowCount > 1 Then
             If DataGridView1.CurrentRow.IsNewRow = False Then
                 DataGridView1.CurrentCell = DataGridView1.Item(StartCol, DataGridView1.RowCount - 1)
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds a line to a grid that shows no new-row line of its own, with the current cell on its
+    ''' first column. The line goes straight into the table: Mono shows a line committed from the
+    ''' grid's new-row line, or from AddNew, twice.
+    ''' </summary>
+    Sub Grid_AddNew(ByVal DataGridView1 As DataGridView)
+        Dim Table As DataTable = CType(CType(DataGridView1.DataSource, BindingSource).List, DataView).Table
+
+        Grid_EndEdit(DataGridView1)
+        Table.Rows.Add(Table.NewRow())
+        DataGridView1.CurrentCell = DataGridView1.Item(0, DataGridView1.RowCount - 1)
+        DataGridView1.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Commits the lines typed into a grid, and leaves out the new ones whose code (the first
+    ''' column) was never typed.
+    ''' </summary>
+    Sub Grid_EndEdit(ByVal DataGridView1 As DataGridView)
+        Dim Source As BindingSource = DataGridView1.DataSource
+
+        DataGridView1.EndEdit()
+        Source.EndEdit()
+        For Each Row As DataRow In CType(Source.List, DataView).Table.Select("ISNULL(TRIM([" & DataGridView1.Columns(0).DataPropertyName & "]), '') = ''", "", DataViewRowState.Added)
+            Row.Delete()
+        Next
     End Sub
 
     Sub Grid_Next(ByRef DataGridView1 As DataGridView)

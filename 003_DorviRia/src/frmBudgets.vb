@@ -36,7 +36,7 @@ Partial Public Class frmBudgets
         Dim Cmd As New ADODB.Command, I As Short
 
         If TabControl1.SelectedIndex > 0 Then
-            If Grid_Delete(Current_Grid(), "Line", Me.Text) Then Save_Flag = True
+            If Grid_DeleteLine(Current_Grid(), Me.Text) Then Save_Flag = True
         ElseIf Trim(Old_Code) = "" Then
             ' the blank set is This Year's, which the calculator falls back on
             MessageBox.Show("This Set cannot be deleted.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -76,7 +76,7 @@ Partial Public Class frmBudgets
 
     Private Sub ButtonNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNew.Click
         If TabControl1.SelectedIndex > 0 Then
-            Grid_New(Current_Grid(), 0)
+            Grid_AddNew(Current_Grid())
         ElseIf Save_It(Save_Flag) = False Then
             ComboBoxCode.Text = ""
             TextBoxDescription.Text = ""
@@ -155,6 +155,7 @@ Partial Public Class frmBudgets
             CheckBoxDepreciation.Checked = BudgetSets.Fields("Own Depreciation").Value <> 0
         End If
         BudgetSets.Close()
+        Set_Keys(LSet(ComboBoxCode.Text, 5))
         PaymentsTableAdapter.Fill(DataSetBudgets.Payments, LSet(ComboBoxCode.Text, 5))
         ReceiptsTableAdapter.Fill(DataSetBudgets.Receipts, LSet(ComboBoxCode.Text, 5))
         Opening_BalancesTableAdapter.Fill(DataSetBudgets.Opening_Balances, LSet(ComboBoxCode.Text, 5))
@@ -162,7 +163,6 @@ Partial Public Class frmBudgets
         Closing_CreditorsTableAdapter.Fill(DataSetBudgets.Closing_Creditors, LSet(ComboBoxCode.Text, 5))
         Closing_DebtorsTableAdapter.Fill(DataSetBudgets.Closing_Debtors, LSet(ComboBoxCode.Text, 5))
         Set_Numbers(ComboBoxCode.Text)
-        Set_Keys(LSet(ComboBoxCode.Text, 5))
         ' Old_Code is the stored key used by the WHERE clause of update and delete.
         Old_Code = ComboBoxCode.Text
         ' Loading fires TextChanged, which sets Save_Flag; it must be cleared after, not before.
@@ -187,18 +187,15 @@ Partial Public Class frmBudgets
         End Select
     End Function
 
-    Private Sub End_Edit(ByVal Source As BindingSource)
-        Dim Line As DataRowView = Source.Current
-
-        ' a line the grid began but whose keys were never typed is left out, not saved
-        If Line Is Nothing OrElse Not Line.IsNew OrElse Not Line.Row.Table.PrimaryKey.Any(Function(C) IsDBNull(Line(C.ColumnName))) Then Source.EndEdit()
-    End Sub
-
     Private Sub frmBudgets_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         e.Cancel = Save_It(Save_Flag)
     End Sub
 
     Private Sub frmBudgets_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Mono adds a bound grid's own new-row line twice, so New adds the lines instead
+        For Each Grid As DataGridView In New DataGridView() {ClassDataGridView1, ClassDataGridView2, ClassDataGridView3, ClassDataGridView4, ClassDataGridView5, ClassDataGridView6}
+            Grid.AllowUserToAddRows = False
+        Next
         BudgetSets.Open("SELECT * FROM [Budget Sets] ORDER BY [Set Number] ASC", cn, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
         While BudgetSets.EOF = False
             ComboBoxCode.Items.Add(BudgetSets.Fields("Set Number").Value)
@@ -230,6 +227,14 @@ Partial Public Class frmBudgets
             Table.Columns("Set Number").DefaultValue = X
             If Table.Columns.Contains("Type") Then Table.Columns("Type").DefaultValue = Abs(Table Is DataSetBudgets.Receipts Or Table Is DataSetBudgets.Closing_Debtors)
             If Table.Columns.Contains("Sub Code") Then Table.Columns("Sub Code").DefaultValue = Space(3)
+            ' a line left before its code is typed keeps a blank code, which Save leaves out
+            If Table.Columns.Contains("Analysis Code") Then Table.Columns("Analysis Code").DefaultValue = Space(4)
+            If Table.Columns.Contains("Aggregate Code") Then Table.Columns("Aggregate Code").DefaultValue = Space(3)
+            If Table.Columns.Contains("Sequence") Then Table.Columns("Sequence").DefaultValue = 1
+            ' the calculator adds up every amount of a line, so none is left empty
+            For Each Column As DataColumn In Table.Columns
+                If Column.DataType Is GetType(Decimal) Then Column.DefaultValue = 0D
+            Next
         Next
     End Sub
 
@@ -297,17 +302,17 @@ Partial Public Class frmBudgets
 
     Private Sub Update_Grids()
         Me.Validate()
-        End_Edit(PaymentsBindingSource)
+        Grid_EndEdit(ClassDataGridView1)
         PaymentsTableAdapter.Update(DataSetBudgets.Payments)
-        End_Edit(ReceiptsBindingSource)
+        Grid_EndEdit(ClassDataGridView2)
         ReceiptsTableAdapter.Update(DataSetBudgets.Receipts)
-        End_Edit(OpeningBalancesBindingSource)
+        Grid_EndEdit(ClassDataGridView3)
         Opening_BalancesTableAdapter.Update(DataSetBudgets.Opening_Balances)
-        End_Edit(ValuationsBindingSource)
+        Grid_EndEdit(ClassDataGridView4)
         ValuationsTableAdapter.Update(DataSetBudgets.Valuations)
-        End_Edit(ClosingCreditorsBindingSource)
+        Grid_EndEdit(ClassDataGridView5)
         Closing_CreditorsTableAdapter.Update(DataSetBudgets.Closing_Creditors)
-        End_Edit(ClosingDebtorsBindingSource)
+        Grid_EndEdit(ClassDataGridView6)
         Closing_DebtorsTableAdapter.Update(DataSetBudgets.Closing_Debtors)
     End Sub
 

@@ -32,7 +32,7 @@ Partial Public Class frmTransactions
     Dim Trans_Year As Short
 
     Private Sub ButtonAddName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddName.Click
-        Dim Name As String, Cmd As New Command, Ref As Integer
+        Dim Name As String, Cmd As New Command, Ref As Integer = 1
 
         Name = Get_Input("Names", "Please enter the new Name.", "Name:", 32, "")
         If Trim(Name) = "" Then Exit Sub
@@ -56,7 +56,7 @@ Partial Public Class frmTransactions
 
         If Trim(Selected_Code) = "" Then Exit Sub
         If TabControl1.SelectedIndex >= 2 Then
-            If Grid_Delete(Current_Grid(), "Line", Me.Text) Then Save_Flag = True
+            If Grid_DeleteLine(Current_Grid(), Me.Text) Then Save_Flag = True
         ElseIf MessageBox.Show("Please confirm the deletion of this " & PayOrRec(Main_Type) & ".", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             ' a deleted entry keeps its number, marked D, and counts no more
             Cmd.ActiveConnection = cn
@@ -89,7 +89,7 @@ Partial Public Class frmTransactions
 
     Private Sub ButtonNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNew.Click
         If TabControl1.SelectedIndex >= 2 Then
-            Grid_New(Current_Grid(), 0)
+            Grid_AddNew(Current_Grid())
         ElseIf Save_It(Save_Flag) = False Then
             ComboBoxTransactionNumber.Text = ""
             Selected_Code = ""
@@ -136,6 +136,9 @@ Partial Public Class frmTransactions
 
         ' the boxes in use must hold valid values before anything is written
         If Not ValidateChildren(ValidationConstraints.Enabled) Then Exit Sub
+        For Each Grid As DataGridView In Grids()
+            Grid_EndEdit(Grid)
+        Next
         If ComboBoxPeriod.SelectedIndex = -1 Then
             MessageBox.Show("Please enter the Period.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             ComboBoxPeriod.Focus()
@@ -255,6 +258,10 @@ Partial Public Class frmTransactions
         Return ClassDataGridView4
     End Function
 
+    Private Function Grids() As DataGridView()
+        Return New DataGridView() {ClassDataGridView1, ClassDataGridView2, ClassDataGridView3, ClassDataGridView4, ClassDataGridView5, ClassDataGridView6}
+    End Function
+
     Private Function Days(ByVal I As Short) As TextBox
         Return TabPage2.Controls("TextBoxPeriod" & I)
     End Function
@@ -266,6 +273,10 @@ Partial Public Class frmTransactions
     Private Sub frmTransactions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim I As Short
 
+        ' Mono adds a bound grid's own new-row line twice, so New adds the lines instead
+        For Each Grid As DataGridView In Grids()
+            Grid.AllowUserToAddRows = False
+        Next
         ' TransType and TransYear are set by the menu: payments 0, receipts 1; this year 0
         Main_Type = TransType
         Contra_Type = 1 - Main_Type
@@ -402,6 +413,10 @@ Partial Public Class frmTransactions
             Table.Columns("Sequence").AutoIncrement = True
             Table.Columns("Sequence").AutoIncrementSeed = Table.Rows.Count + 1
             Table.Columns("Action Year").DefaultValue = 0
+            ' the calculator and the verify passes read every line's sub code and amounts
+            Table.Columns("Sub Code").DefaultValue = Space(3)
+            Table.Columns("Quantity").DefaultValue = 0D
+            Table.Columns("Value").DefaultValue = 0D
         Next
     End Sub
 
