@@ -57,4 +57,35 @@ Public Class ConversionTests
         Assert.Equal(0L, Db.Scalar(Current, "SELECT COUNT(*) FROM [Names]"))
         Assert.Equal(0L, Db.Scalar(Current, "SELECT COUNT(*) FROM [Closing]"))
     End Sub
+
+    ''' <summary>Waits for a visible window of another program whose title matches (the count-th of them), and presses Enter on it.</summary>
+    Private Sub Answer(ByVal Title As String, Optional ByVal Count As Integer = 1)
+        For Try_No As Integer = 1 To 120
+            Dim Search As Process = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name """ & Title & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim Found() As String = Search.StandardOutput.ReadToEnd().Split(New Char() {vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            If Found.Length >= Count Then
+                Threading.Thread.Sleep(1000)
+                Process.Start("xdotool", "windowfocus --sync " & Found(Found.Length - 1) & " key Return").WaitForExit()
+                Exit Sub
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Throw New TimeoutException(Title)
+    End Sub
+
+    <Fact> Public Sub Start_On_Version5_Data_Runs_FIN6_Which_Converts_It()
+        Dim Bus As String = First_Run().Replace("\", "/") & "BUS1/FINANCAL.MDB"
+        Run("UPDATE [Business Parameters] SET [Version Number] = 5")
+        DorviRia.basHeader.cn.Close()
+        ' Mono writes the registry out three seconds after a change
+        Threading.Thread.Sleep(4000)
+        Process.Start(New ProcessStartInfo("mono", "DorviRia.exe") With {.UseShellExecute = False, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
+        Answer("^FINANCIALdata Accounts$")
+        Answer("^FINANCIALdata$")
+        ' FIN6, then its closing message
+        Answer("^DorviRia")
+        Answer("^DorviRia", 2)
+
+        Assert.Equal(7L, Db.Scalar(Bus, "SELECT [Version Number] FROM [Business Parameters]"))
+    End Sub
 End Class

@@ -84,11 +84,13 @@ Public Class StartTests
     <Fact> Public Sub Update_Check_Reads_The_Latest_Version_From_The_Update_Address()
         First_Run()
         Dim Latest As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(Latest, "99.0.0.0")
+        IO.File.WriteAllText(Latest, "99.0.0.0" & vbLf)
         Set_RegistryKey("Update Address", New Uri(Latest).AbsoluteUri)
         Forms.frmDownloadUpdate.Show()
 
-        Assert.StartsWith("Version 99.0.0.0 of FINANCIALdata is available", Forms.frmDownloadUpdate.Label1.Text)
+        Dim Message As Label = Forms.frmDownloadUpdate.Label1
+        Assert.Equal("Version 99.0.0.0 of FINANCIALdata is available from " & New Uri(Latest).AbsoluteUri & ".", Message.Text)
+        Assert.InRange(Message.GetPreferredSize(New Size(Message.Width, 0)).Height, 1, Message.Height)
         Forms.frmDownloadUpdate.Dispose()
     End Sub
 

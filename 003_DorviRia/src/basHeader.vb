@@ -931,7 +931,7 @@ Module basHeader
         Dim Loc As String
 
         Loc = System.Reflection.Assembly.GetExecutingAssembly.Location()
-        PROG_PATH = Left(Loc, InStrRev(Loc, "\"))
+        PROG_PATH = Left(Loc, InStrRev(Loc, IO.Path.DirectorySeparatorChar))
         HELP_FILE = PROG_PATH & PRODUCT & "data.chm"
         REG_KEY = "Software\\Solrevo\\" & PRODUCT & "data"
     End Sub

@@ -24,7 +24,7 @@ Partial Class frmDownloadUpdate
         '
         Me.Label1.AutoSize = False
         Me.Label1.Location = New System.Drawing.Point(12, 12)
-        Me.Label1.Size = New System.Drawing.Size(336, 26)
+        Me.Label1.Size = New System.Drawing.Size(336, 52)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = ""
         Me.Label1.Name = "Label1"

@@ -7,7 +7,7 @@ Public Class frmDownloadUpdate
         Address = Get_RegistryKey("Update Address")
         If Address = "" Then Address = "http://localhost/" & APP_NAME & "/version.txt"
         Try
-            Latest = Trim(New Net.WebClient().DownloadString(Address))
+            Latest = New Net.WebClient().DownloadString(Address).Trim()
             If New Version(Latest) > New Version(Get_AppNumber()) Then
                 Label1.Text = "Version " & Latest & " of " & APP_NAME & " is available from " & Address & "."
             Else

@@ -7,7 +7,8 @@ Public Class frmSetup
 
     Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
         If SetupFlag = 0 Then
-            If Not Check_Key(Trim(TextBoxKey.Text), APP_NO, APP_NO) Then
+            ' a key whose own expiry has passed is refused, as Check_Expiry would refuse it
+            If Not Check_Key(Trim(TextBoxKey.Text), APP_NO, APP_NO) OrElse Get_Expiry() < Today Then
                 MessageBox.Show("The Activation Key is not valid.", Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 TextBoxKey.Focus()
                 Exit Sub
