@@ -14,6 +14,7 @@ Public Class ConversionTests
         BUS_FILE = Data & "BUS" & Number & "\FINANCAL.MDB"
         Create_BusDb()
         Execute(BUS_FILE, "UPDATE [Business Parameters] SET [Version Number] = " & Version & ", [Business Name] = 'Farm " & Number & "'")
+        Execute(BUS_FILE, "UPDATE [Headings] SET [Copyright] = 'Farm " & Number & " Ltd'")
         Execute(BUS_FILE, "INSERT INTO [Names] VALUES ('Smith''s Mill', 0, 'Mill Lane', '', '', '', '01234', '', 1)")
         Execute(BUS_FILE, "INSERT INTO [Transactions] ([Year],[Type],[Transaction Number],[Period],[Date],[Desc],[Name],[Contra],[Cash],[Bank],[Cheque Number],[Main or Contra],[Contra Number],[Bank Number],[Status],[Date Reconcilled]) VALUES (0,0,1,3,#03/15/2026#,'Seed',0,0,0,125.5,'100001','M',0,0,' ',#03/31/2026#)")
         Execute(BUS_FILE, "INSERT INTO [Transaction Analysis] ([Year],[Type],[Transaction Number],[Sub Type],[Sequence],[Analysis Code],[Sub Code],[Desc],[Action Year],[Quantity],[Value]) VALUES (0,0,1,'T',1,'2000','   ','Seed',0,2,125.5)")
@@ -46,6 +47,7 @@ Public Class ConversionTests
         Assert.True(Form.IsDisposed)
         Assert.Equal(7L, Db.Scalar(Old, "SELECT [Version Number] FROM [Business Parameters]"))
         Assert.Equal("Farm 1", CStr(Db.Scalar(Old, "SELECT [Business Name] FROM [Business Parameters]")).Trim())
+        Assert.Equal("Farm 1 Ltd", CStr(Db.Scalar(Old, "SELECT [Copyright] FROM [Headings]")).Trim())
         Assert.Equal("Smith`s Mill", CStr(Db.Scalar(Old, "SELECT [Code] FROM [Names]")).Trim())
         Dim Trans As Object() = Db.Query(Old, "SELECT [Date],[Bank],[Cheque Number] FROM [Transactions]").Single()
         Assert.Equal(New Date(2026, 3, 15), Date.FromOADate(CDbl(Trans(0))))

@@ -2,11 +2,18 @@ Imports Xunit
 Imports DorviRia
 
 Public Class PrintTests
-    ''' <summary>Waits for the printer (CUPS with its cups-pdf printer) to write a new PDF, and returns its text.</summary>
-    Public Shared Function Printed(ByVal Since As Date) As String
-        Dim Folder As String = "/root/PDF"
+    ''' <summary>The PDF files that CUPS's cups-pdf printer has written: it prints into PDF in the home of the printing user in the password file.</summary>
+    Public Shared Function Printed() As String()
+        For Each User As String In IO.File.ReadAllLines("/etc/passwd")
+            If User.StartsWith(Environment.UserName & ":") AndAlso IO.Directory.Exists(User.Split(":"c)(5) & "/PDF") Then Return IO.Directory.GetFiles(User.Split(":"c)(5) & "/PDF", "*.pdf")
+        Next
+        Return New String() {}
+    End Function
+
+    ''' <summary>Waits for the printer to write a PDF that is not one of those printed before, and returns its text.</summary>
+    Public Shared Function Printed(ByVal Before() As String) As String
         For Try_No As Integer = 1 To 60
-            Dim Files = If(IO.Directory.Exists(Folder), IO.Directory.GetFiles(Folder, "*.pdf").Where(Function(F) IO.File.GetLastWriteTime(F) >= Since).ToArray(), New String() {})
+            Dim Files() As String = Printed().Except(Before).ToArray()
             If Files.Length > 0 Then
                 Threading.Thread.Sleep(500)
                 Dim Text As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & Files(0) & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
@@ -18,12 +25,13 @@ Public Class PrintTests
     End Function
 
     <Fact> Public Sub Print_File_Prints_The_Lines_Under_The_Heading()
-        Dim Since As Date = Now.AddSeconds(-1)
+        First_Run()
+        Dim Before() As String = Printed()
         Dim FileName As String = IO.Path.GetTempFileName()
         IO.File.WriteAllLines(FileName, {"Seed      100.00", "Wages      40.00"})
         Print_File("Test Print", FileName, "Cash Book", 0)
 
-        Dim Words As String = System.Text.RegularExpressions.Regex.Replace(Printed(Since), "\s+", " ")
+        Dim Words As String = System.Text.RegularExpressions.Regex.Replace(Printed(Before), "\s+", " ")
         Assert.StartsWith("Cash Book Seed 100.00 Wages 40.00", Words.Trim())
     End Sub
 End Class

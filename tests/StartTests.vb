@@ -95,6 +95,7 @@ Public Class StartTests
     End Sub
 
     <Fact> Public Sub Error_Dialog_Shows_The_Message()
+        First_Run()
         Ui.Reset()
         MyThreadHandler(Nothing, New Threading.ThreadExceptionEventArgs(New InvalidOperationException("Disk full")))
 

@@ -458,7 +458,7 @@ Public Class frmConversion6
         Dim SQL1 As String
 
         SQL1 = "SELECT * FROM [Headings]"
-        Table1.Open(SQL1, cn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
+        Table1.Open(SQL1, cn2, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         SQL1 = "UPDATE [Headings] SET [Copyright] = '" & Table1.Fields("Copyright").Value & "'"
         cn.Execute(SQL1)
         Table1.Close()

@@ -130,9 +130,16 @@ Namespace DataSetTransactionsTableAdapters
     ''' pre-payment. Fill takes the year, type and transaction number.
     ''' </summary>
     Public Class Main_AnalysisTableAdapter : Inherits TableAdapter
+        Private ReadOnly Sub_Type As String
+
         Public Sub New(Optional ByVal Sub_Type As String = "T")
-            MyBase.New("Transaction Analysis", "[Year] = ? AND [Type] = ? AND [Transaction Number] = ? AND [Sub Type] = '" & Sub_Type & "' ORDER BY [Sequence]")
+            MyBase.New("Transaction Analysis", "[Year] = ? AND [Type] = ? AND [Transaction Number] = ? AND [Sub Type] = ? ORDER BY [Sequence]")
+            Me.Sub_Type = Sub_Type
         End Sub
+
+        Public Shadows Function Fill(ByVal DataTable As DataTable, ByVal Year As Integer, ByVal Type As Integer, ByVal Transaction_Number As Integer) As Integer
+            Return MyBase.Fill(DataTable, Year, Type, Transaction_Number, Sub_Type)
+        End Function
     End Class
 
     Public Class Main_Last_Year_AnalysisTableAdapter : Inherits Main_AnalysisTableAdapter

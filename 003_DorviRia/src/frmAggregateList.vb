@@ -12,10 +12,19 @@ Public Class frmAggregateList
         End Get
     End Property
 
-    Private Sub frmAggregateList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Codes As New Recordset
+    ''' <summary>The values of the ? marks in Source.</summary>
+    Protected Overridable ReadOnly Property Values() As Object()
+        Get
+            Return New Object() {}
+        End Get
+    End Property
 
-        Codes.Open(Source, cn, CursorTypeEnum.adOpenForwardOnly, LockTypeEnum.adLockOptimistic)
+    Private Sub frmAggregateList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim Cmd As New Command, Codes As Recordset
+
+        Cmd.ActiveConnection = cn
+        Cmd.CommandText = Source
+        Codes = Cmd.Execute(, Values)
         Do While Not Codes.EOF
             ListBox1.Items.Add(Codes.Fields("Code").Value & " " & Trim(Codes.Fields("Desc").Value))
             If Trim(Codes.Fields("Code").Value) = Trim(SelectionString) Then ListBox1.SelectedIndex = ListBox1.Items.Count - 1
@@ -34,7 +43,13 @@ Public Class frmAnalysisList : Inherits frmAggregateList
 
     Protected Overrides ReadOnly Property Source() As String
         Get
-            Return "SELECT * FROM [Analysis Codes] WHERE [Type] = " & OtherType & " ORDER BY [Code] ASC"
+            Return "SELECT * FROM [Analysis Codes] WHERE [Type] = ? ORDER BY [Code] ASC"
+        End Get
+    End Property
+
+    Protected Overrides ReadOnly Property Values() As Object()
+        Get
+            Return New Object() {OtherType}
         End Get
     End Property
 

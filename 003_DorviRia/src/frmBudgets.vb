@@ -124,7 +124,7 @@ Partial Public Class frmBudgets
         Else
             Update_Grids()
             Set_Record("UPDATE [Budget Sets] SET [Desc] = ?,[Own Opening Balances] = ?,[Own Opening Valuations] = ?" _
-                & ",[Own Depreciation] = ?,[Set Number] = ? WHERE [Set Number] = ?", New_Code)
+                & ",[Own Depreciation] = ?,[Set Number] = ? WHERE [Set Number] = ?", New_Code, LSet(Old_Code, 5))
         End If
     End Sub
 
@@ -251,14 +251,17 @@ Partial Public Class frmBudgets
     ''' Writes the set's own row with the SQL given, then renames its lines when the set number
     ''' changed, and selects the set again.
     ''' </summary>
-    Private Sub Set_Record(ByVal SQL As String, ByVal New_Code As String)
+    Private Sub Set_Record(ByVal SQL As String, ByVal New_Code As String, ByVal ParamArray Where() As Object)
         Dim Cmd As New ADODB.Command, I As Short
+        Dim Values As New List(Of Object)(New Object() {LSet(TextBoxDescription.Text, 32), Abs(CheckBoxOpeningBalances.Checked) _
+                , Abs(CheckBoxValuations.Checked), Abs(CheckBoxDepreciation.Checked), New_Code})
 
+        ' the values of the WHERE clause, if the SQL has one, follow the set's own
+        Values.AddRange(Where)
         Cmd.ActiveConnection = cn
         Cmd.CommandText = SQL
         Try
-            Cmd.Execute(, New Object() {LSet(TextBoxDescription.Text, 32), Abs(CheckBoxOpeningBalances.Checked) _
-                , Abs(CheckBoxValuations.Checked), Abs(CheckBoxDepreciation.Checked), New_Code, LSet(Old_Code, 5)})
+            Cmd.Execute(, Values.ToArray())
         Catch ex As Exception
             MessageBox.Show("The Set Number you entered already exists. Please enter a different one.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             ComboBoxCode.Focus()

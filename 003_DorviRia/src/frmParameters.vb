@@ -21,8 +21,8 @@ Partial Public Class frmParameters
     'Variable Declarations
 
     ''' <summary>
-    ''' A Boolean field starts as False, so no save is wanted until code sets this flag; nothing
-    ''' here resets it between saves.
+    ''' A Boolean field starts as False, so no save is wanted until code sets this flag; a save
+    ''' resets it.
     ''' </summary>
     Dim Save_Flag As Boolean 'Flags to show that the user wants to save an entry
 

@@ -131,7 +131,7 @@ Partial Public Class frmTransactions
     End Sub
 
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
-        Dim Cmd As New Command, Number As Integer, Contra_Number As Integer, I As Short, Amount As Decimal
+        Dim Cmd As New Command, Number As Integer, Contra_Number As Integer, I As Short, Amount As Decimal, Scheduled As Boolean
         Dim Counter() As String = {"No of Payments", "No of Receipts"}
 
         ' the boxes in use must hold valid values before anything is written
@@ -185,7 +185,11 @@ Partial Public Class frmTransactions
         ' the days of a scheduled entry
         Cmd.CommandText = "DELETE FROM [Transaction Details] WHERE [Year] = ? AND [Type] = ? AND [Transaction Number] = ?"
         Cmd.Execute(, New Object() {Trans_Year, Main_Type, Number})
-        If Enumerable.Range(1, 12).Any(Function(P) Schedule(P).Checked) Then
+        Scheduled = False
+        For I = 1 To 12
+            If Schedule(I).Checked Then Scheduled = True
+        Next I
+        If Scheduled Then
             Cmd.CommandText = "INSERT INTO [Transaction Details] ([Year],[Type],[Transaction Number],[Starting Date],[Ending Date],[Suspended]) VALUES (?,?,?,?,?,?)"
             Cmd.Execute(, New Object() {Trans_Year, Main_Type, Number, DateTimePickerStartDate.Value.Date, DateTimePickerEndDate.Value.Date, Abs(CheckBoxSuspended.Checked)})
             For I = 1 To 12
@@ -271,7 +275,7 @@ Partial Public Class frmTransactions
     End Sub
 
     Private Sub frmTransactions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim I As Short
+        Dim Cmd As New Command, I As Short
 
         ' Mono adds a bound grid's own new-row line twice, so New adds the lines instead
         For Each Grid As DataGridView In Grids()
@@ -297,7 +301,9 @@ Partial Public Class frmTransactions
             Names.MoveNext()
         Loop
         Names.Close()
-        Transactions.Open("SELECT * FROM [Transactions] WHERE [Year] = " & Trans_Year & " AND [Type] = " & Main_Type & " AND [Status] <> 'D' ORDER BY [Transaction Number] ASC", cn, CursorTypeEnum.adOpenForwardOnly, LockTypeEnum.adLockOptimistic)
+        Cmd.ActiveConnection = cn
+        Cmd.CommandText = "SELECT * FROM [Transactions] WHERE [Year] = ? AND [Type] = ? AND [Status] <> 'D' ORDER BY [Transaction Number] ASC"
+        Transactions = Cmd.Execute(, New Object() {Trans_Year, Main_Type})
         Do While Not Transactions.EOF
             ComboBoxTransactionNumber.Items.Add(CStr(Transactions.Fields("Transaction Number").Value))
             Transactions.MoveNext()
@@ -341,12 +347,18 @@ Partial Public Class frmTransactions
         Cmd.CommandText = "SELECT * FROM [Transaction Details] WHERE [Year] = ? AND [Type] = ? AND [Transaction Number] = ?"
         Details = Cmd.Execute(, New Object() {Trans_Year, Main_Type, CInt(Val(Selected_Code))})
         For I = 1 To 12
-            Schedule(I).Checked = Not Details.EOF AndAlso Details.Fields("Selected " & I).Value <> 0
-            Days(I).Text = If(Details.EOF, "", CStr(Details.Fields("Day " & I).Value))
-            Activated(I).Text = If(Details.EOF, "", CStr(Details.Fields("Activated " & I).Value))
+            Schedule(I).Checked = False
+            Days(I).Text = ""
+            Activated(I).Text = ""
         Next I
-        CheckBoxSuspended.Checked = Not Details.EOF AndAlso Details.Fields("Suspended").Value <> 0
+        CheckBoxSuspended.Checked = False
         If Not Details.EOF Then
+            For I = 1 To 12
+                Schedule(I).Checked = Details.Fields("Selected " & I).Value <> 0
+                Days(I).Text = Details.Fields("Day " & I).Value
+                Activated(I).Text = Details.Fields("Activated " & I).Value
+            Next I
+            CheckBoxSuspended.Checked = Details.Fields("Suspended").Value <> 0
             DateTimePickerStartDate.Value = Details.Fields("Starting Date").Value
             DateTimePickerEndDate.Value = Details.Fields("Ending Date").Value
         End If
@@ -367,10 +379,11 @@ Partial Public Class frmTransactions
         Dim Cmd As New Command
 
         ' the counters of each year are kept in [Control Values]
-        Misc.Open("SELECT * FROM [Control Values] WHERE [Year] = " & Trans_Year, cn, CursorTypeEnum.adOpenForwardOnly, LockTypeEnum.adLockOptimistic)
+        Cmd.ActiveConnection = cn
+        Cmd.CommandText = "SELECT * FROM [Control Values] WHERE [Year] = ?"
+        Misc = Cmd.Execute(, New Object() {Trans_Year})
         Next_Number = Misc.Fields(Counter).Value + 1
         Misc.Close()
-        Cmd.ActiveConnection = cn
         Cmd.CommandText = "UPDATE [Control Values] SET [" & Counter & "] = ? WHERE [Year] = ?"
         Cmd.Execute(, New Object() {Next_Number, Trans_Year})
     End Function

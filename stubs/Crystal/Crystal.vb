@@ -12,8 +12,6 @@ Namespace CrystalDecisions.Shared
     End Enum
 
     Public Enum PaperOrientation
-        DefaultPaperOrientation = 0
-        Portrait = 1
         Landscape = 2
     End Enum
 

@@ -11,14 +11,12 @@ Namespace ADODB
 
     Public Enum CursorTypeEnum
         adOpenForwardOnly = 0
-        adOpenKeyset = 1
         adOpenDynamic = 2
         adOpenStatic = 3
     End Enum
 
     Public Enum LockTypeEnum
         adLockReadOnly = 1
-        adLockPessimistic = 2
         adLockOptimistic = 3
     End Enum
 
@@ -396,9 +394,7 @@ End Namespace
 Namespace ADOX
 
     Public Enum DataTypeEnum
-        adInteger = 3
         adCurrency = 6
-        adDate = 7
         adWChar = 130
         adVarWChar = 202
     End Enum
@@ -463,8 +459,6 @@ Namespace ADOX
                     SQLType = "TEXT (" & If(DefinedSize > 0, DefinedSize, 255) & ")"
                 Case DataTypeEnum.adCurrency
                     SQLType = "CURRENCY"
-                Case DataTypeEnum.adDate
-                    SQLType = "DATETIME"
                 Case Else
                     SQLType = "INTEGER"
             End Select
