@@ -1101,7 +1101,7 @@ Module basHeader
 
     Function Grid_Delete(ByRef DataGridView1 As DataGridView, ByVal Item As String, ByVal Title As String) As Boolean
         Grid_Delete = False
-        If DataGridView1.RowCount > 1 Then
+        If DataGridView1.RowCount > If(DataGridView1.AllowUserToAddRows, 1, 0) Then
             If DataGridView1.CurrentRow.IsNewRow = False Then
                 If MessageBox.Show("Please confirm the deletion of this " & Item & " ?", Title, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                     DataGridView1.Rows.Remove(DataGridView1.CurrentRow)
