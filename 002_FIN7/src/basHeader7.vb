@@ -171,7 +171,9 @@ Module basHeader7
         ' Engine Type 5 asks for the Jet 4 file format. Create writes the file to disk and fails
         ' if BUS_FILE already exists, so the caller must supply a path not yet in use.
         catNew.Create("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & BUS_FILE & ";Jet OLEDB:Engine Type=5")
+        catNew.ActiveConnection.Close()
         NewBusiness.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & BUS_FILE)
+        Try
         ' Each call below touches only its own table, so their order is free. Each table name may
         ' be created only once per file.
         Create_Aggregate()
@@ -205,9 +207,11 @@ Module basHeader7
         Create_TransactionDetails()
         Create_Valuations()
         Create_Vat()
-        ' If any statement above fails, the error raises out before this Close, so NewBusiness
-        ' stays open on a partly built file.
-        NewBusiness.Close()
+        ' If any statement above fails, the error still raises out, but only after NewBusiness
+        ' is closed on the partly built file.
+        Finally
+            NewBusiness.Close()
+        End Try
         catNew = Nothing
     End Sub
     Public Sub Create_Cash()
@@ -557,8 +561,8 @@ Module basHeader7
 
         sqlstr = sqlstr & ",'" & Space(20) & "','" & Space(20) & "'"
         sqlstr = sqlstr & ",'" & Space(20) & "','" & Space(10) & "'"
-        sqlstr = sqlstr & ",#" & Format_Date(Today) & "#," & Month(Today) & ",0,0,0"
-        sqlstr = sqlstr & ",#" & Format_Date(Today) & "#,1,1,1,0,0,0,1,0,1,0,0,0,0"
+        sqlstr = sqlstr & ",#" & Format_Date(Today) & "#," & Month(Today) & ",0"
+        sqlstr = sqlstr & ",#" & Format_Date(Today) & "#,0,0,1,1,1,0,0,0,1,0,1,0,0,0,0"
         sqlstr = sqlstr & ",'" & Space(5) & "','" & Space(5) & "',7)"
 
         NewBusiness.Execute(sqlstr)
@@ -658,10 +662,15 @@ Module basHeader7
         sqlstr = sqlstr & ",[Buildings Depreciation],[Bank Balance],[Cash in Hand])"
         sqlstr = sqlstr & " VALUES ("
 
-        ' Exactly 24 values for the 24 columns listed, each four spaces long. The count must
+        ' Exactly 24 values for the 24 columns listed, each as many spaces as its column is wide:
+        ' four for the first 12, three for the rest. The count must
         ' change whenever that list changes.
         For i = 1 To 24
-            sqlstr = sqlstr & "'" & Space(4) & "'"
+            If i <= 12 Then
+                sqlstr = sqlstr & "'" & Space(4) & "'"
+            Else
+                sqlstr = sqlstr & "'" & Space(3) & "'"
+            End If
             If i < 24 Then
                 sqlstr = sqlstr & ","
             Else
@@ -783,7 +792,7 @@ Module basHeader7
     Public Function Format_Date(ByVal Date1 As Date) As String
         ' Jet reads a #...# date literal month first whatever the Windows locale, so the month
         ' leads: day 3 of month 4 is written "04/03/" followed by the year.
-        Format_Date = Format(Date1, "MM/dd/yyyy")
+        Format_Date = Date1.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
     End Function
 
     Public Sub Get_Config()
