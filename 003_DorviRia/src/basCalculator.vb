@@ -816,7 +816,7 @@ Module basCalculator
 
         If OpBalances <> 0 Then X = SetNumber Else X = Space(5)
 
-        SQLSTR = "SELECT * FROM [Cash Balances] WHERE [Set Number] = '" & LSet(SetNumber, 5) & "'"
+        SQLSTR = "SELECT * FROM [Cash Balances] WHERE [Set Number] = '" & X & "'"
         Cash.Open(SQLSTR, cn, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
         If Not Cash.EOF Then
             For I = 1 To LastPeriod
@@ -1251,8 +1251,17 @@ Module basCalculator
             ErrorFlag = True
             Cursor.Current = Cursors.Default
             MessageBox.Show(Err.Description, APP_NAME, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Call CloseRecordsets()
             frmMessage.Dispose()
         End Try
+    End Sub
+    Private Sub CloseRecordsets()
+        For Each rs As ADODB.Recordset In New ADODB.Recordset() {Aggregate, Analysis, BudgetSets, Cash, CashAndBank, CashFlow, Interest, Misc, Params, Profit, ProfitSets, Snap, Snap1, Special, Transactions, VatCodes}
+            If (rs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then
+                If rs.EditMode <> ADODB.EditModeEnum.adEditNone Then rs.CancelUpdate()
+                rs.Close()
+            End If
+        Next
     End Sub
     Public Sub SetHeadings()
         Dim ctr, X As Short

@@ -20,6 +20,17 @@ Namespace ADODB
         adLockOptimistic = 3
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
+    Public Enum EditModeEnum
+        adEditNone = 0
+        adEditInProgress = 1
+        adEditAdd = 2
+    End Enum
+
     Public Class Connection
         Friend Db As SqliteConnection
 
@@ -37,6 +48,12 @@ Namespace ADODB
             Db.Dispose()
             Db = Nothing
         End Sub
+
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(Db Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
 
         Public Sub Execute(ByVal CommandText As String)
             Run(CommandText, Nothing)
@@ -157,6 +174,19 @@ Namespace ADODB
             Edit = Nothing
             Adding = False
         End Sub
+
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(Names Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
+
+        Public ReadOnly Property EditMode As EditModeEnum
+            Get
+                If Edit Is Nothing Then Return EditModeEnum.adEditNone
+                Return If(Adding, EditModeEnum.adEditAdd, EditModeEnum.adEditInProgress)
+            End Get
+        End Property
 
         Public ReadOnly Property EOF As Boolean
             Get
