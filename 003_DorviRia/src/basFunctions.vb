@@ -16,7 +16,7 @@ Module basFunctions
             RecNo = 0
             SQL = "SELECT * FROM [" & S(Ndx) & "]"
             Analysis.Open(SQL, cn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
-            Call Show_Status(S(Ndx), "Verifying Analysis", CShort(Analysis.RecordCount), False)
+            Call Show_Status(S(Ndx), "Verifying Analysis", CShort(Math.Min(Analysis.RecordCount, Short.MaxValue)), False)
             Do While Not Analysis.EOF
                 Start = True
                 If Ndx = 0 Then
@@ -47,7 +47,7 @@ Module basFunctions
                 End If
                 Analysis.MoveNext()
                 RecNo += 1
-                Call Update_Status(CShort(RecNo))
+                Call Update_Status(CShort(Math.Min(RecNo, CLng(Short.MaxValue))))
             Loop
             Analysis.Close()
         Next Ndx
@@ -65,7 +65,7 @@ Module basFunctions
         SQL = "SELECT * FROM [Transactions] WHERE ([Year] = 0 Or [Year] = 1)"
         SQL &= " AND [Status] <> 'D' ORDER BY [Year],[Transaction Number] ASC"
         Transactions.Open(SQL, cn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
-        Call Show_Status("Processing", "Transactions", CShort(Transactions.RecordCount), False)
+        Call Show_Status("Processing", "Transactions", CShort(Math.Min(Transactions.RecordCount, Short.MaxValue)), False)
         Do While Not Transactions.EOF
             Sequence = 1
             Total = 0
@@ -88,7 +88,7 @@ Module basFunctions
             If Math.Round(Total, 3) <> Math.Round(Amount, 3) Then MessageBox.Show("Please check " & PayOrRec(CInt(Transactions.Fields("Type").Value)) & " " & Transactions.Fields("Transaction Number").Value, "Verifying Transactions", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Transactions.MoveNext()
             RecNo += 1
-            Call Update_Status(CShort(RecNo))
+            Call Update_Status(CShort(Math.Min(RecNo, CLng(Short.MaxValue))))
         Loop
         Transactions.Close()
         frmMessage.Dispose()
