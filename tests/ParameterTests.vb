@@ -30,7 +30,7 @@ Public Class ParameterTests
         Assert.Equal(New Object() {10D, "Hill Farm", "Top Road", True, True, True, 7.5D, "100200", 20D}, Shown.ToArray())
         Assert.Equal("Hill Farm", IO.File.ReadAllText(Data & "DAT/FINNAMES.DAT").Trim())
         Assert.Equal("7.5", Db.Scalar(Data & "BUS1/FINANCAL.MDB", "SELECT [Desc] FROM [Interest Codes] WHERE [Code] = 3"))
-        Assert.Equal(0.0, CDbl(Db.Scalar(Data & "BUS1/FINANCAL.MDB", "SELECT [Vat Date] FROM [Business Parameters]")))
+        Assert.Equal(Today.ToOADate(), CDbl(Db.Scalar(Data & "BUS1/FINANCAL.MDB", "SELECT [Vat Date] FROM [Business Parameters]")))
     End Sub
 
     <Fact> Public Sub A_Letter_In_A_Number_Box_Is_Refused_And_Closing_Asks_To_Save()

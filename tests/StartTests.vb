@@ -42,7 +42,13 @@ Public Class StartTests
                    Ui.Button(F, "OK").PerformClick()
                End Sub)
         Ui.Act(Sub(F) F.Close())
-        Forms.frmMenu.MenuNewBusiness.PerformClick()
+        Dim Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Forms.frmMenu.MenuNewBusiness.PerformClick()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
 
         Assert.Equal(0, Ui.Pending)
         Assert.Equal(2, BusNum)

@@ -282,7 +282,9 @@ Module basHeader
         Catalog.Create("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & BUS_FILE & _
                         ";Jet OLEDB:Engine Type=5")
 
+        Catalog.ActiveConnection.Close()
         NewBusiness.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & BUS_FILE)
+        Try
         Call Create_Aggregate()
         Call Create_Analysis()
         Call Create_Bank()
@@ -330,7 +332,9 @@ Module basHeader
         Call Get_Controls(NewBusiness)
         Call Set_Code5(FileNo, "Names")
 
-        NewBusiness.Close()
+        Finally
+            NewBusiness.Close()
+        End Try
         FileClose(FileNo)
         Catalog.ActiveConnection = Nothing
         Catalog = Nothing
@@ -638,8 +642,8 @@ Module basHeader
         Next I
         SQL = SQL & ",'" & New String(" ", 20) & "','" & New String(" ", 20) & "'"
         SQL = SQL & ",'" & New String(" ", 20) & "','" & New String(" ", 10) & "'"
-        SQL = SQL & ",#" & Format_Date(Today) & "#," & Month(Today) & ",0,0,0"
-        SQL = SQL & ",#" & Format_Date(Today) & "#,1,1,1,0,0,0,1,0,1,0,0,0,0"
+        SQL = SQL & ",#" & Format_Date(Today) & "#," & Month(Today) & ",0"
+        SQL = SQL & ",#" & Format_Date(Today) & "#,0,0,1,1,1,0,0,0,1,0,1,0,0,0,0"
         SQL = SQL & ",'" & New String(" ", 5) & "','" & New String(" ", 5) & "',7)"
 
         NewBusiness.Execute(SQL)
@@ -733,7 +737,7 @@ Module basHeader
         SQL = SQL & ",[Buildings Depreciation],[Bank Balance],[Cash in Hand])"
         SQL = SQL & " VALUES ("
         For I = 1 To 24
-            SQL = SQL & "'" & New String(" ", 4) & "'"
+            SQL = SQL & "'" & New String(" ", If(I <= 12, 4, 3)) & "'"
             If I < 24 Then SQL = SQL & "," Else SQL = SQL & ")"
         Next I
         NewBusiness.Execute(SQL)
@@ -901,7 +905,7 @@ Module basHeader
     End Sub
 
     Function Format_Date(ByVal Date1 As Date) As String
-        Format_Date = Format(Date1, "MM/dd/yyyy")
+        Format_Date = Date1.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
     End Function
 
     Function Get_AggregateCodes(ByVal Item As String, ByVal NoSpecial As Integer) As String
@@ -1263,8 +1267,8 @@ Module basHeader
                     Exit Sub
                 End If
             Else
-                If InStr(1, UCase(CBox.Items(I)) _
-                , UCase(SearchString)) Then
+                If InStr(1, CBox.Items(I).ToString _
+                , SearchString, If(MatchCase, CompareMethod.Binary, CompareMethod.Text)) Then
                     CBox.SelectedIndex = I
                     Exit Sub
                 End If
@@ -1624,8 +1628,8 @@ Module basHeader
 
         Dim Rs As New Recordset
 
-        Rs.Open("SELECT * FROM [Control Codes] WHERE [Code] <= '" & Sql_Text(strCode) & "'" _
-            , Conn, CursorTypeEnum.adOpenForwardOnly, LockTypeEnum.adLockOptimistic)
+        Rs.Open("SELECT * FROM [Control Codes] WHERE [Code] <= '" & Sql_Text(strCode) & "' ORDER BY [Code]" _
+            , Conn, CursorTypeEnum.adOpenStatic, LockTypeEnum.adLockOptimistic)
         If Rs.EOF = False Then
             Rs.MoveLast()
             Set_Controls = Rs.Fields().Item("Code").Value()
