@@ -56,6 +56,8 @@ Module basPrintTextFile
             Finally
                 'Close the streamReader
                 streamToPrint.Close()
+                If printFont IsNot Nothing Then printFont.Dispose()
+                If printFontBold IsNot Nothing Then printFontBold.Dispose()
 
             End Try
 
@@ -113,7 +115,7 @@ Module basPrintTextFile
         ev.Graphics.DrawString(COPYRIGHT, printFont, Brushes.Black, leftMargin, yPos, New StringFormat)
 
         'If more lines exists, print another page.
-        If Not line Is Nothing Then
+        If Not line Is Nothing AndAlso streamToPrint.Peek() <> -1 Then
             ' line is Nothing only when the file ended during this page.
             ev.HasMorePages = True
         Else
