@@ -53,6 +53,7 @@ Public Class frmProfitAndLossReports
 		' Each run makes a new Jet 4.0 file (Engine Type=5) from Get_TempFile, so both tables
 		' always start empty.
 		Catalog.Create("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DB_FILE & ";Jet OLEDB:Engine Type=5")
+		Catalog.ActiveConnection.Close()
 		TEMP.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DB_FILE)
 		Catalog.ActiveConnection = TEMP
 
@@ -108,7 +109,6 @@ Public Class frmProfitAndLossReports
 
 		Selection = ""
 		Code = ""
-		If NoOfCols > 6 Then Code = "a"
 
 		' Printing asks for the printer before any work, and Cancel stops before the file is
 		' built.
@@ -119,6 +119,7 @@ Public Class frmProfitAndLossReports
 		Call Set_ProfitAnalysis()
 		' Set_ProfitAnalysis sets ErrorFlag, so the report opens only after a full build.
 		If Not ErrorFlag Then
+			If NoOfCols > 6 Then Code = "a"
 			Selection = "{Profit_And_Loss_Comparison.Aggregate Code} >= {Special_Codes.Outputs} And {Profit_And_Loss_Comparison.Aggregate Code} < {Special_Codes.Private}"
 			Call View_Report("Profit and Loss Comparison", "FINCAL7" & Code, "", "", Selection, Index, PrintDialog1.PrinterSettings.Copies, 0, DB_FILE, "", "", 100, False, PrintDialog1.PrinterSettings.PrinterName)
 		End If
@@ -144,6 +145,15 @@ Public Class frmProfitAndLossReports
 		Catch ex As Exception
 
 			ErrorFlag = True
+			If Table1.State <> ADODB.ObjectStateEnum.adStateClosed Then
+				If Table1.EditMode <> ADODB.EditModeEnum.adEditNone Then Table1.CancelUpdate()
+				Table1.Close()
+			End If
+			If Snap2.State <> ADODB.ObjectStateEnum.adStateClosed Then Snap2.Close()
+			If Snap.State <> ADODB.ObjectStateEnum.adStateClosed Then Snap.Close()
+			If Misc.State <> ADODB.ObjectStateEnum.adStateClosed Then Misc.Close()
+			If ProfitSets.State <> ADODB.ObjectStateEnum.adStateClosed Then ProfitSets.Close()
+			If TEMP.State <> ADODB.ObjectStateEnum.adStateClosed Then TEMP.Close()
 			System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 			System.Windows.Forms.MessageBox.Show(Err.Description, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
 			frmMessage.Dispose()
@@ -168,9 +178,9 @@ Public Class frmProfitAndLossReports
 		If Table1.EOF Then Table1.AddNew()
 		NoOfCols = 1
 		Index = 0
-		' The loop ends after 50 rows or when NoOfCols reaches 12, so at most eleven sets are
+		' The loop ends after 50 rows or when NoOfCols passes 12, so at most twelve sets are
 		' gathered.
-		Do While Index < 50 And NoOfCols < 12
+		Do While Index < 50 And NoOfCols <= 12
 			' Blank entries are skipped even when selected, because no set stands behind them.
 			If ListBox1.GetSelected(Index) And Trim(ListBox1.Items.Item(Index).ToString) <> "" Then
 				ProfitSets.Open("SELECT * FROM [Profit And Loss Sets] WHERE [Set Number] = " & Index + 1, cn, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockOptimistic)
