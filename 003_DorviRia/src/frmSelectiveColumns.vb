@@ -97,7 +97,7 @@ Public Class frmSelectiveColumns
     End Sub
 
     Private Sub ComboBoxValuationSet_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxValuationSet.SelectedIndexChanged
-        TextBoxValuationSet.Text = LSet(ComboBoxValuationSet.Text, 5)
+        TextBoxValuationSet.Text = LSet(If(ComboBoxValuationSet.SelectedIndex <> 0, ComboBoxValuationSet.Text, ""), 5)
 
     End Sub
 
