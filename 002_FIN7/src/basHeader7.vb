@@ -174,41 +174,41 @@ Module basHeader7
         catNew.ActiveConnection.Close()
         NewBusiness.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & BUS_FILE)
         Try
-        ' Each call below touches only its own table, so their order is free. Each table name may
-        ' be created only once per file.
-        Create_Aggregate()
-        Create_Analysis()
-        Create_Bank()
-        Create_Budgets()
-        Create_BudgetSets()
-        Create_Cash()
-        Create_CashAndBank()
-        Create_CashFlow()
-        ' Create_Closing takes the connection as a parameter, so the Closing table can also be
-        ' built on a connection other than NewBusiness.
-        Create_Closing(NewBusiness)
-        Create_Controls()
-        Create_Headings()
-        Create_Headings2()
-        Create_Interest()
-        Create_Misc()
-        Create_Misc2()
-        Create_Names()
-        Create_Opening()
-        Create_OtherParams()
-        Create_Params()
-        Create_ProfitAndLoss()
-        Create_ProfitAndLossSets()
-        Create_Quantities()
-        Create_SpecialCodes()
-        Create_SubAnalysis()
-        Create_Transactions()
-        Create_TransactionAnalysis()
-        Create_TransactionDetails()
-        Create_Valuations()
-        Create_Vat()
-        ' If any statement above fails, the error still raises out, but only after NewBusiness
-        ' is closed on the partly built file.
+            ' Each call below touches only its own table, so their order is free. Each table name may
+            ' be created only once per file.
+            Create_Aggregate()
+            Create_Analysis()
+            Create_Bank()
+            Create_Budgets()
+            Create_BudgetSets()
+            Create_Cash()
+            Create_CashAndBank()
+            Create_CashFlow()
+            ' Create_Closing takes the connection as a parameter, so the Closing table can also be
+            ' built on a connection other than NewBusiness.
+            Create_Closing(NewBusiness)
+            Create_Controls()
+            Create_Headings()
+            Create_Headings2()
+            Create_Interest()
+            Create_Misc()
+            Create_Misc2()
+            Create_Names()
+            Create_Opening()
+            Create_OtherParams()
+            Create_Params()
+            Create_ProfitAndLoss()
+            Create_ProfitAndLossSets()
+            Create_Quantities()
+            Create_SpecialCodes()
+            Create_SubAnalysis()
+            Create_Transactions()
+            Create_TransactionAnalysis()
+            Create_TransactionDetails()
+            Create_Valuations()
+            Create_Vat()
+            ' If any statement above fails, the error still raises out, but only after NewBusiness
+            ' is closed on the partly built file.
         Finally
             NewBusiness.Close()
         End Try
