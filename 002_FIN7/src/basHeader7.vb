@@ -663,8 +663,8 @@ Module basHeader7
         sqlstr = sqlstr & " VALUES ("
 
         ' Exactly 24 values for the 24 columns listed, each as many spaces as its column is wide:
-        ' four for the first 12, three for the rest. The count must
-        ' change whenever that list changes.
+        ' four for the first 12, three for the rest. The count must change whenever that list
+        ' changes.
         For i = 1 To 24
             If i <= 12 Then
                 sqlstr = sqlstr & "'" & Space(4) & "'"
