@@ -666,11 +666,7 @@ Module basHeader7
         ' four for the first 12, three for the rest. The count must change whenever that list
         ' changes.
         For i = 1 To 24
-            If i <= 12 Then
-                sqlstr = sqlstr & "'" & Space(4) & "'"
-            Else
-                sqlstr = sqlstr & "'" & Space(3) & "'"
-            End If
+            sqlstr = sqlstr & "'" & Space(If(i <= 12, 4, 3)) & "'"
             If i < 24 Then
                 sqlstr = sqlstr & ","
             Else

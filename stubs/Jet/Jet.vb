@@ -28,7 +28,6 @@ Namespace ADODB
     Public Enum EditModeEnum
         adEditNone = 0
         adEditInProgress = 1
-        adEditAdd = 2
     End Enum
 
     Public Class Connection
@@ -183,8 +182,7 @@ Namespace ADODB
 
         Public ReadOnly Property EditMode As EditModeEnum
             Get
-                If Edit Is Nothing Then Return EditModeEnum.adEditNone
-                Return If(Adding, EditModeEnum.adEditAdd, EditModeEnum.adEditInProgress)
+                Return If(Edit Is Nothing, EditModeEnum.adEditNone, EditModeEnum.adEditInProgress)
             End Get
         End Property
 
