@@ -23,6 +23,15 @@ Public Class ConversionTests
             SQL &= If(I = 3, ",1,400", ",0,0")
         Next
         Execute(BUS_FILE, SQL & ",1,400,0,50)")
+        Execute(BUS_FILE, "INSERT INTO [Control Codes] VALUES ('D  ','Owner''s drawings')")
+        Execute(BUS_FILE, "INSERT INTO [Vat Codes] VALUES (1,'Farmer''s rate')")
+        Execute(BUS_FILE, "UPDATE [Interest Codes] SET [Desc] = 'Bank''s rate' WHERE [Code] = 1")
+        Execute(BUS_FILE, "INSERT INTO [FC Headings] ([Set Number],[Title],[Heading 1]) VALUES (1,'Owner''s plan','Apr')")
+        SQL = "INSERT INTO [Cash Flow] VALUES (1,0,'Owner''s',1,'100','2000','   ',1"
+        For I As Integer = 1 To 30
+            SQL &= ",0"
+        Next
+        Execute(BUS_FILE, SQL & ")")
         Return BUS_FILE
     End Function
 
@@ -56,6 +65,11 @@ Public Class ConversionTests
         Assert.Equal(400.0, CDbl(Db.Scalar(Old, "SELECT [Value 3] FROM [Budgets]")))
         Assert.Equal(50.0, CDbl(Db.Scalar(Old, "SELECT [Closing Value] FROM [Closing] WHERE [Set Number] = '  1  '")))
         Assert.Equal(12L, Db.Scalar(Old, "SELECT COUNT(*) FROM [Interest Codes]"))
+        Assert.Equal("Owner`s drawings", CStr(Db.Scalar(Old, "SELECT [Desc] FROM [Control Codes]")).Trim())
+        Assert.Equal("Farmer`s rate", CStr(Db.Scalar(Old, "SELECT [Desc] FROM [Vat Codes]")).Trim())
+        Assert.Equal("Bank`s rate", CStr(Db.Scalar(Old, "SELECT [Desc] FROM [Interest Codes] WHERE [Code] = 1")).Trim())
+        Assert.Equal({"Owner`s plan", "Apr", ""}, Db.Query(Old, "SELECT [Title],[Heading 1],[Heading 2] FROM [FC Headings]").Single().Select(Function(V) CStr(V).Trim()))
+        Assert.Equal("Owner`s", CStr(Db.Scalar(Old, "SELECT [Title] FROM [Cash Flow]")).Trim())
         Assert.Equal(0L, Db.Scalar(Current, "SELECT COUNT(*) FROM [Names]"))
         Assert.Equal(0L, Db.Scalar(Current, "SELECT COUNT(*) FROM [Closing]"))
     End Sub

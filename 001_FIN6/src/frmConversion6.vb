@@ -347,7 +347,7 @@ Public Class frmConversion6
             Next
             SQL1 = SQL1 & ",[Total Quantity],[Total Value],[Overall Quantity],[Overall Value])"
             SQL1 = SQL1 & " VALUES (" & Table1.Fields("Set Number").Value & "," & Table1.Fields("Type").Value
-            SQL1 = SQL1 & ",'" & Table1.Fields("Title").Value & "'," & Table1.Fields("Sequence").Value
+            SQL1 = SQL1 & ",'" & Check_String(Table1.Fields("Title").Value) & "'," & Table1.Fields("Sequence").Value
             SQL1 = SQL1 & ",'" & Table1.Fields("Aggregate Code").Value & "','" & Table1.Fields("Analysis Code").Value & "'"
             SQL1 = SQL1 & ",'" & Check_String(Table1.Fields("Sub Code").Value) & "'," & Table1.Fields("Flow Number").Value
             For Cnt = 1 To 13
@@ -394,7 +394,7 @@ Public Class frmConversion6
 
         While Not Table1.EOF
             SQL1 = "INSERT INTO [Control Codes] ([Code],[Desc])"
-            SQL1 = SQL1 & " VALUES ('" & Table1.Fields("Code").Value & "','" & Table1.Fields("Desc").Value & "')"
+            SQL1 = SQL1 & " VALUES ('" & Table1.Fields("Code").Value & "','" & Check_String(Table1.Fields("Desc").Value) & "')"
             cn.Execute(SQL1)
             Table1.MoveNext()
             Update_ProgressBar()
@@ -438,13 +438,14 @@ Public Class frmConversion6
 
         While Not Table1.EOF
             SQL1 = "INSERT INTO [FC Headings] ([Set Number],[Title]"
-            ' Twelve heading columns, [Heading 1] to [Heading 12], each copied as a text literal.
+            ' Twelve heading columns, [Heading 1] to [Heading 12], each copied as a text literal. The
+            ' calculator fills only the columns it shows, so the others are Null and go in blank.
             For Cnt = 1 To 12
                 SQL1 = SQL1 & ",[Heading" & Str(Cnt) & "]"
             Next
-            SQL1 = SQL1 & ") VALUES (" & Table1.Fields("Set Number").Value & ",'" & Table1.Fields("Title").Value & "'"
+            SQL1 = SQL1 & ") VALUES (" & Table1.Fields("Set Number").Value & ",'" & Check_String(Table1.Fields("Title").Value) & "'"
             For Cnt = 1 To 12
-                SQL1 = SQL1 & ",'" & Table1.Fields("Heading" & Str(Cnt)).Value & "'"
+                SQL1 = SQL1 & ",'" & Check_String(Table1.Fields("Heading" & Str(Cnt)).Value & "") & "'"
             Next
             SQL1 = SQL1 & ")"
             cn.Execute(SQL1)
@@ -474,7 +475,7 @@ Public Class frmConversion6
         While Not Table1.EOF
             ' Rows are matched by Code, so only codes already present in the new [Interest Codes]
             ' get their description copied. Others are dropped without error.
-            SQL1 = "UPDATE [Interest Codes] SET [Desc] = '" & Table1.Fields("Desc").Value & "'"
+            SQL1 = "UPDATE [Interest Codes] SET [Desc] = '" & Check_String(Table1.Fields("Desc").Value) & "'"
             SQL1 = SQL1 & " WHERE [Code] = " & Table1.Fields("Code").Value
             cn.Execute(SQL1)
             Table1.MoveNext()
@@ -876,7 +877,7 @@ Public Class frmConversion6
 
         While Not Table1.EOF
             SQL1 = "INSERT INTO [Vat Codes] ([Code],[Desc])"
-            SQL1 = SQL1 & " VALUES ('" & Table1.Fields("Code").Value & "','" & Table1.Fields("Desc").Value & "')"
+            SQL1 = SQL1 & " VALUES ('" & Table1.Fields("Code").Value & "','" & Check_String(Table1.Fields("Desc").Value) & "')"
             cn.Execute(SQL1)
             Table1.MoveNext()
             Update_ProgressBar()
